@@ -1,0 +1,1 @@
+CREATE TABLE bilgiler (adi TEXT, soyadi TEXT, fakulte TEXT, bolum TEXT);

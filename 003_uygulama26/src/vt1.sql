@@ -1,0 +1,1 @@
+CREATE TABLE giris (kuladi TEXT, sifre TEXT);
