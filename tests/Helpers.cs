@@ -63,7 +63,8 @@ static class Helpers
         return (T)form.Controls.Find(name, true)[0];
     }
 
-    // Clicks the button and answers every message box that opens meanwhile; returns their texts.
+    // Clicks the button and answers every message box that opens meanwhile; returns their texts,
+    // read from the field where Mono's message box keeps its text.
     public static List<string> Click(Form form, string button, DialogResult answer = DialogResult.OK)
     {
         var texts = new List<string>();

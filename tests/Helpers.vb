@@ -50,7 +50,8 @@ Module Helpers
         Return form.Controls.Find(name, True)(0)
     End Function
 
-    ' Clicks the button and answers every message box that opens meanwhile; returns their texts.
+    ' Clicks the button and answers every message box that opens meanwhile; returns their texts,
+    ' read from the field where Mono's message box keeps its text.
     Function Click(form As Form, button As String, Optional answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim texts As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
