@@ -27,6 +27,10 @@ namespace System.Data.OleDb
 
         public void Open()
         {
+            if (Sqlite != null)
+            {
+                throw new InvalidOperationException("The connection was not closed. The connection's current state is open.");
+            }
             // |DataDirectory| is the AppDomain's "DataDirectory" data where set, else the program's folder.
             string dataDirectory = AppDomain.CurrentDomain.GetData("DataDirectory") as string ?? AppDomain.CurrentDomain.BaseDirectory;
             string source = (string)new DbConnectionStringBuilder { ConnectionString = connectionString }["Data Source"];
@@ -62,7 +66,7 @@ namespace System.Data.OleDb
     {
         public void AddWithValue(string parameterName, object value)
         {
-            Add(value ?? DBNull.Value);
+            Add(value);
         }
     }
 
@@ -90,6 +94,11 @@ namespace System.Data.OleDb
             MatchCollection placeholders = Regex.Matches(commandText, @"@\w+");
             for (int i = 0; i < Parameters.Count; i++)
             {
+                // As with the provider, null is no value (DBNull.Value is NULL), and the command fails.
+                if (Parameters[i] == null)
+                {
+                    throw new InvalidOperationException("Parameter " + placeholders[i].Value + " has no default value.");
+                }
                 command.Parameters.AddWithValue(placeholders[i].Value, Parameters[i]);
             }
             return command;

@@ -43,22 +43,31 @@ namespace uygulama27
                 sorgu.Parameters.AddWithValue("@adi", txtadi.Text);
                 sorgu.Parameters.AddWithValue("@soyadi", txtsoyadi.Text);
                 // SelectedItem is null when the user typed into the combo instead of picking an
-                // entry, so whatever the provider does with a null value is what gets stored.
-                sorgu.Parameters.AddWithValue("@fakulte", ComboFak.SelectedItem);
-                sorgu.Parameters.AddWithValue("@bolum", ComboBol.SelectedItem);
+                // entry; the provider refuses a null value, so DBNull.Value stores an empty field.
+                sorgu.Parameters.AddWithValue("@fakulte", ComboFak.SelectedItem ?? DBNull.Value);
+                sorgu.Parameters.AddWithValue("@bolum", ComboBol.SelectedItem ?? DBNull.Value);
 
                 // Nothing here catches a failed Open or insert, so an exception skips the message
-                // and leaves the form filled in.
-                baglanti.Open();
-                sorgu.ExecuteNonQuery();
-                sorgu.Dispose();
-                baglanti.Dispose();
-                baglanti.Close();
+                // and leaves the form filled in; the connection is released all the same.
+                try
+                {
+                    baglanti.Open();
+                    sorgu.ExecuteNonQuery();
+                }
+                finally
+                {
+                    sorgu.Dispose();
+                    baglanti.Dispose();
+                    baglanti.Close();
+                }
 
                 System.Windows.Forms.MessageBox.Show("Bilgileriniz başarıyla kaydedilmiştir !", "Bilgilendirme", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information, System.Windows.Forms.MessageBoxDefaultButton.Button1);
 
                 txtadi.Clear();
                 txtsoyadi.Clear();
+                // Setting the text alone leaves the last pick selected, and the next save would store it.
+                ComboFak.SelectedIndex = -1;
+                ComboBol.SelectedIndex = -1;
                 ComboFak.ResetText();
                 ComboBol.ResetText();
                 ComboFak.Text = "Birini Seçiniz";

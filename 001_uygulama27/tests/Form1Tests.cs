@@ -70,6 +70,12 @@ namespace uygulama27.Tests
             Assert.Equal("Birini Seçiniz", Faculties.Text);
             Assert.Equal("Birini Seçiniz", Departments.Text);
             Assert.False(Departments.Enabled);
+
+            // Saved again with nothing picked from the lists: both fields are stored empty.
+            Find<TextBox>(form, "txtadi").Text = "Ayşe";
+            Find<TextBox>(form, "txtsoyadi").Text = "Kaya";
+            Assert.Equal(new[] { Saved }, Click(form, "btnkaydet"));
+            Assert.Equal(new object[] { "Ayşe", "Kaya", DBNull.Value, DBNull.Value }, Sql(data, "select adi, soyadi, fakulte, bolum from bilgiler")[1]);
         }
 
         [Fact]
