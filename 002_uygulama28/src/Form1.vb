@@ -28,14 +28,21 @@ Public Class Form1
             sorgu.Parameters.AddWithValue("@yildizsay", ComboSay.SelectedItem)
             sorgu.Parameters.AddWithValue("@yorum", txtyorum.Text)
             baglanti.Open()
-            sorgu.ExecuteNonQuery()
-            baglanti.Close()
+            Try
+                sorgu.ExecuteNonQuery()
+            Finally
+                baglanti.Close()
+            End Try
             MessageBox.Show("Bilgileriniz Kaydedildi !", "Kayıt Başarılı", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
             txtfilmadi.Clear()
             txtyonetmen.Clear()
             txtyorum.Clear()
             txtfilmadi.Focus()
+            ErrorProvider1.Clear()
+            ' Setting the text alone leaves the last pick selected, and the next save would store it.
+            ComboSay.SelectedIndex = -1
+            ComboYapim.SelectedIndex = -1
             ComboSay.ResetText()
             ComboYapim.ResetText()
             ' Restores the startup placeholder, which matches no list item.

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Reflection
 Imports Xunit
 
@@ -43,6 +44,20 @@ Public Class Form1Tests
         For Each field In Fields
             Assert.Equal(If(field.StartsWith("Combo"), "Birini Seçiniz", ""), Find(form, field).Text)
         Next
+
+        ' The lists show "Birini Seçiniz" again, so a save with no new year and stars is refused.
+        Find(form, "txtfilmadi").Text = "Sürü"
+        Find(form, "txtyonetmen").Text = "Zeki Ökten"
+        Find(form, "txtyorum").Text = "Berlin"
+        Assert.Empty(Click(form, "btnkaydet"))
+        Assert.Single(Sql(data, "select * from filmler"))
+
+        ' A save that fails on an empty data file leaves the next one free to work.
+        File.WriteAllText(data, "")
+        Fill(form)
+        Assert.ThrowsAny(Of Exception)(Function() Click(form, "btnkaydet"))
+        File.Delete(data)
+        Assert.Equal({"Bilgileriniz Kaydedildi !"}, Click(form, "btnkaydet"))
     End Sub
 
     <Fact>
