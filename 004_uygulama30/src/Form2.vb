@@ -13,6 +13,8 @@ Public Class Form2
     Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=|DataDirectory|\meteor.mdb; Persist Security info=False;")
     Dim sorgu As New OleDbCommand
     Dim dr As OleDbDataReader
+    ' The date of the record on screen: update and delete act on it, whatever the picker shows now.
+    Dim tarih As String
 
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ComboBolge.Enabled = False
@@ -30,58 +32,62 @@ Public Class Form2
     Private Sub BtnAra_Click(sender As Object, e As EventArgs) Handles BtnAra.Click
         sorgu = New OleDbCommand("Select * From anatablo where tarih like @tarih", baglanti)
         ' The date is sent as "dd.MM.yyyy" text, with day and month padded to two digits. Update
-        ' and delete send the same format so they match the rows found here.
+        ' and delete send the date of the row found here.
         sorgu.Parameters.AddWithValue("@tarih", DateTimePicker1.Value.ToString("dd.MM.yyyy"))
         baglanti.Open()
 
-        dr = sorgu.ExecuteReader
+        Try
+            dr = sorgu.ExecuteReader
 
-        If dr.HasRows = False Then
-            MessageBox.Show("Bu bilgiyi içeren herhangi bir kayıt bulunamadı !", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-        Else
+            If dr.HasRows = False Then
+                MessageBox.Show("Bu bilgiyi içeren herhangi bir kayıt bulunamadı !", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            Else
 
-            ' If several rows share the date, each one overwrites the controls, so the last row
-            ' read is what shows.
-            Do While dr.Read
-                ' Codes 1 to 10 map to the radio buttons in the same order the update handler
-                ' writes them. Any other code leaves the previous choice checked.
-                If dr("havadurumukodu") = 1 Then
-                    RadioGünesli.Checked = True
-                ElseIf dr("havadurumukodu") = 2 Then
-                    RadioAzbulutlu.Checked = True
-                ElseIf dr("havadurumukodu") = 3 Then
-                    RadioBulutlu.Checked = True
-                ElseIf dr("havadurumukodu") = 4 Then
-                    RadioGokgurultulu.Checked = True
-                ElseIf dr("havadurumukodu") = 5 Then
-                    RadioKarlaKarısık.Checked = True
-                ElseIf dr("havadurumukodu") = 6 Then
-                    RadioKarYagışlı.Checked = True
-                ElseIf dr("havadurumukodu") = 7 Then
-                    RadioParcalıBulutlu.Checked = True
-                ElseIf dr("havadurumukodu") = 8 Then
-                    RadioSaganakYagıs.Checked = True
-                ElseIf dr("havadurumukodu") = 9 Then
-                    RadioSisli.Checked = True
-                ElseIf dr("havadurumukodu") = 10 Then
-                    RadioYeryerYagmurlu.Checked = True
-                End If
+                ' If several rows share the date, each one overwrites the controls, so the last row
+                ' read is what shows.
+                Do While dr.Read
+                    ' Codes 1 to 10 map to the radio buttons in the same order the update handler
+                    ' writes them. Any other code leaves the previous choice checked.
+                    If dr("havadurumukodu") = 1 Then
+                        RadioGünesli.Checked = True
+                    ElseIf dr("havadurumukodu") = 2 Then
+                        RadioAzbulutlu.Checked = True
+                    ElseIf dr("havadurumukodu") = 3 Then
+                        RadioBulutlu.Checked = True
+                    ElseIf dr("havadurumukodu") = 4 Then
+                        RadioGokgurultulu.Checked = True
+                    ElseIf dr("havadurumukodu") = 5 Then
+                        RadioKarlaKarısık.Checked = True
+                    ElseIf dr("havadurumukodu") = 6 Then
+                        RadioKarYagışlı.Checked = True
+                    ElseIf dr("havadurumukodu") = 7 Then
+                        RadioParcalıBulutlu.Checked = True
+                    ElseIf dr("havadurumukodu") = 8 Then
+                        RadioSaganakYagıs.Checked = True
+                    ElseIf dr("havadurumukodu") = 9 Then
+                        RadioSisli.Checked = True
+                    ElseIf dr("havadurumukodu") = 10 Then
+                        RadioYeryerYagmurlu.Checked = True
+                    End If
 
-                GroupBox1.Enabled = True
-                txtyorum.Enabled = True
-                BtnGuncelle.Enabled = True
-                BtnSil.Enabled = True
-                ' The region and province boxes stay disabled and only display the loaded values.
-                ' The update uses the province text to find the row.
-                ComboBolge.Text = dr("bolge")
-                Comboil.Text = dr("il")
-                txtyorum.Text = dr("yorum")
+                    GroupBox1.Enabled = True
+                    txtyorum.Enabled = True
+                    BtnGuncelle.Enabled = True
+                    BtnSil.Enabled = True
+                    ' The region and province boxes stay disabled and only display the loaded values.
+                    ' The update and the delete use the province text to find the row.
+                    ComboBolge.Text = dr("bolge")
+                    Comboil.Text = dr("il")
+                    txtyorum.Text = dr("yorum")
+                    tarih = dr("tarih")
 
-            Loop
-        End If
+                Loop
+            End If
 
-        dr.Close()
-        baglanti.Close()
+            dr.Close()
+        Finally
+            baglanti.Close()
+        End Try
 
     End Sub
 
@@ -139,12 +145,13 @@ Public Class Form2
             sorgu.Parameters.AddWithValue("@havadurumu", str)
             sorgu.Parameters.AddWithValue("@yorum", txtyorum.Text)
             sorgu.Parameters.AddWithValue("@il", Comboil.Text)
-            sorgu.Parameters.AddWithValue("@tarih", DateTimePicker1.Value.ToString("dd.MM.yyyy"))
+            sorgu.Parameters.AddWithValue("@tarih", tarih)
             baglanti.Open()
-
-            sorgu.ExecuteNonQuery()
-
-            baglanti.Close()
+            Try
+                sorgu.ExecuteNonQuery()
+            Finally
+                baglanti.Close()
+            End Try
 
             MessageBox.Show("Bilgileriniz başarıyla güncellenmiştir !", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
@@ -157,12 +164,16 @@ Public Class Form2
             Dim result As DialogResult = MessageBox.Show("Kayıt siliniyor ! İşlemi onaylıyor musunuz ?", "Bilgilendirme", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
 
             If result = DialogResult.Yes Then
-                ' This matches on date only, so every row of that day is removed.
-                sorgu = New OleDbCommand("Delete From anatablo Where tarih=@tarih", baglanti)
-                sorgu.Parameters.AddWithValue("@tarih", DateTimePicker1.Value.ToString("dd.MM.yyyy"))
+                ' Like the update, this matches the province and date of the record on screen.
+                sorgu = New OleDbCommand("Delete From anatablo Where il=@il and tarih=@tarih", baglanti)
+                sorgu.Parameters.AddWithValue("@il", Comboil.Text)
+                sorgu.Parameters.AddWithValue("@tarih", tarih)
                 baglanti.Open()
-                sorgu.ExecuteNonQuery()
-                baglanti.Close()
+                Try
+                    sorgu.ExecuteNonQuery()
+                Finally
+                    baglanti.Close()
+                End Try
 
                 MessageBox.Show("Bilgiler veritabanından silinmiştir.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Else

@@ -67,6 +67,14 @@ Public Class Form2Tests
         Assert.Equal(New Object() {"05.03.2024", "İstanbul", 3L, "Bulutlu", "Serin"}, stored(0))
         Assert.Equal(New Object() {"05.03.2024", "İzmir", 9L, "Sisli", "Sisli sabah"}, stored(1))
         Assert.Equal(New Object() {"06.03.2024", "İzmir", 2L, "Az Bulutlu", "Rüzgarlı"}, stored(2))
+
+        ' With the picker moved on since the search, the update still takes the row on screen.
+        Find(form, "DateTimePicker1").Value = New Date(2024, 3, 6)
+        Find(form, "txtyorum").Text = "Öğlen açtı"
+        Click(form, "BtnGuncelle")
+        stored = Sql(data, Rows)
+        Assert.Equal("Öğlen açtı", stored(1)(4))
+        Assert.Equal("Rüzgarlı", stored(2)(4))
     End Sub
 
     <Fact>
@@ -82,11 +90,15 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub DeleteConfirmedRemovesEveryRowOfThatDate()
+    Public Sub DeleteConfirmedRemovesOnlyTheRowOnScreen()
         Search(5)
+        ' The picker moved on since the search does not change which row goes.
+        Find(form, "DateTimePicker1").Value = New Date(2024, 3, 6)
         Assert.Equal({Question, "Bilgiler veritabanından silinmiştir."}, Click(form, "BtnSil", DialogResult.Yes))
 
-        Assert.Equal("06.03.2024", Assert.Single(Sql(data, Rows))(0))
+        Dim stored = Sql(data, Rows)
+        Assert.Equal({"05.03.2024", "06.03.2024"}, stored.Select(Function(row) row(0)))
+        Assert.Equal({"İstanbul", "İzmir"}, stored.Select(Function(row) row(1)))
         AssertEnabled(False, "DateTimePicker1", "BtnAra", "BtnGuncelle", "BtnSil", "txtyorum", "GroupBox1")
     End Sub
 
