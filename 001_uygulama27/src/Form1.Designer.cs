@@ -214,17 +214,14 @@ namespace uygulama27
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler obj = ComboFak_SelectedIndexChanged;
-				var combobox = _ComboFak;
-				if ((combobox != null))
+				if ((_ComboFak != null))
 				{
-					combobox.SelectedIndexChanged -= obj;
+					_ComboFak.SelectedIndexChanged -= ComboFak_SelectedIndexChanged;
 				}
 				_ComboFak = value;
-				combobox = _ComboFak;
-				if ((combobox != null))
+				if ((_ComboFak != null))
 				{
-					combobox.SelectedIndexChanged += obj;
+					_ComboFak.SelectedIndexChanged += ComboFak_SelectedIndexChanged;
 				}
 			}
 		}
@@ -249,17 +246,14 @@ namespace uygulama27
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler obj = btnkaydet_Click;
-				var button = _btnkaydet;
-				if ((button != null))
+				if ((_btnkaydet != null))
 				{
-					button.Click -= obj;
+					_btnkaydet.Click -= btnkaydet_Click;
 				}
 				_btnkaydet = value;
-				button = _btnkaydet;
-				if ((button != null))
+				if ((_btnkaydet != null))
 				{
-					button.Click += obj;
+					_btnkaydet.Click += btnkaydet_Click;
 				}
 			}
 		}
