@@ -24,9 +24,7 @@ namespace uygulama27.My
 			get {
 				
 				if ((addedHandler == false)) {
-					object obj = addedHandlerLockObject;
-                    global::Microsoft.VisualBasic.CompilerServices.ObjectFlowControl.CheckForSyncLockOnValueType(obj);
-                    lock (obj) {
+					lock (addedHandlerLockObject) {
 						if ((addedHandler == false)) {
 							global::uygulama27.My.MyProject.Application.Shutdown += AutoSaveSettings;
 							addedHandler = true;
@@ -105,7 +103,7 @@ namespace uygulama27.My
 				[global::System.Diagnostics.DebuggerHidden()]
 				get {
 					if ((m_ThreadStaticValue == null)) {
-						m_ThreadStaticValue = global::System.Activator.CreateInstance<T>();
+						m_ThreadStaticValue = new T();
 					}
 					return m_ThreadStaticValue;
 				}
@@ -128,7 +126,7 @@ namespace uygulama27.My
 			[global::System.Diagnostics.DebuggerHidden()]
 			public override bool Equals(object o)
 			{
-				return base.Equals(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(o));
+				return base.Equals(o);
 			}
 			
 			[global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
@@ -190,7 +188,7 @@ namespace uygulama27.My
 			[global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
 			public override bool Equals(object o)
 			{
-				return base.Equals(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(o));
+				return base.Equals(o);
 			}
 			
 			[global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]

@@ -141,7 +141,7 @@ namespace uygulama26.My {
 
             [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
             public override bool Equals(object o) {
-                return base.Equals(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(o));
+                return base.Equals(o);
             }
 
             [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
@@ -166,7 +166,7 @@ namespace uygulama26.My {
             [global::System.Diagnostics.DebuggerHidden()]
             [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
             public override bool Equals(object o) {
-                return base.Equals(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(o));
+                return base.Equals(o);
             }
 
             [global::System.Diagnostics.DebuggerHidden()]
@@ -220,7 +220,7 @@ namespace uygulama26.My {
         
         private static bool addedHandler;
 
-        private static object addedHandlerLockObject = global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(new object());
+        private static object addedHandlerLockObject = new object();
         
         #region " My.Settings Auto-Save Functionality "
         [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
@@ -235,19 +235,10 @@ namespace uygulama26.My {
         public static MySettings Default {
             get {
                 if ((addedHandler == false)) {
-                    object obj = addedHandlerLockObject;
-                    global::Microsoft.VisualBasic.CompilerServices.ObjectFlowControl.CheckForSyncLockOnValueType(obj);
-                    bool lockTaken = false;
-                    try {
-                        global::System.Threading.Monitor.Enter(obj, ref lockTaken);
+                    lock (addedHandlerLockObject) {
                         if ((addedHandler == false)) {
                             global::uygulama26.My.MyProject.Application.Shutdown += new global::Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler(MySettings.AutoSaveSettings);
                             addedHandler = true;
-                        }
-                    }
-                    finally {
-                        if (lockTaken) {
-                            global::System.Threading.Monitor.Exit(obj);
                         }
                     }
                 }
