@@ -26,7 +26,7 @@ Public Class Form2
     End Sub
 
     Private Sub kapat_Click(sender As Object, e As EventArgs) Handles kapat.Click
-        [Close]()
+        Close()
     End Sub
 
     Private Sub BtnAra_Click(sender As Object, e As EventArgs) Handles BtnAra.Click
